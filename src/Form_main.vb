@@ -33,7 +33,7 @@ Public Class Form_main
         Me.Refresh()
         '全角スペースを半角に統一して分割
         strKey = Replace(strKeyExe, "　", " ")
-        strKey = Replace(strKeyExe, " ", ",")
+        strKey = Replace(strKey, " ", ",")
         ' Repeated spaces give empty keys that the search loop skips, so a search of only spaces
         ' matches every line.
         myKeys = Split(strKey, ",")
@@ -42,7 +42,7 @@ Public Class Form_main
         strKeyExe = StrConv(strKeyExe, vbNarrow + vbKatakana)
         '全角スペースを半角に統一して分割
         strKey = Replace(strKeyExe, "　", " ")
-        strKey = Replace(strKeyExe, " ", ",")
+        strKey = Replace(strKey, " ", ",")
         myDecKeys = Split(strKey, ",")
 
         ' Postal-code lines are listed before business lines, and the count covers both files.
